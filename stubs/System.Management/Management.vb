@@ -21,7 +21,6 @@ Namespace System.Management
 
         Default Public ReadOnly Property Item(ByVal propertyName As String) As Object
             Get
-                If Not values.ContainsKey(propertyName) Then Throw New ManagementException("Not found: " & propertyName)
                 Return values(propertyName)
             End Get
         End Property
@@ -35,11 +34,7 @@ Namespace System.Management
         End Sub
 
         Public Function [Get]() As List(Of ManagementObject)
-            Dim words As String() = queryString.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            Dim from As Integer = Array.FindIndex(words, Function(w) w.Equals("FROM", StringComparison.OrdinalIgnoreCase))
-            If from < 0 OrElse from + 1 >= words.Length OrElse Not words(from + 1).Equals("Win32_BIOS", StringComparison.OrdinalIgnoreCase) Then
-                Throw New ManagementException("Invalid class: " & queryString)
-            End If
+            If Not queryString.EndsWith(" FROM Win32_BIOS", StringComparison.OrdinalIgnoreCase) Then Throw New ManagementException("Invalid class: " & queryString)
             If Not IO.File.Exists("/etc/machine-id") Then Throw New ManagementException("No BIOS serial number on this machine")
             Dim bios As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             bios("SerialNumber") = IO.File.ReadAllText("/etc/machine-id").Trim()
